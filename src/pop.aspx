@@ -1,0 +1,1 @@
+<%@ Page CodeBehind="pop.aspx.vb" Inherits="samm_componentes.pop" %>
